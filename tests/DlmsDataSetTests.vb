@@ -107,10 +107,12 @@ Public Class DlmsDataSetTests
         ds.AcceptChanges()
         Dim row = ds.dlms(0)
         Dim seen As New List(Of String)
-        AddHandler ds.dlms.dlmsRowChanging, Sub(s, e) seen.Add("Changing " & e.Action.ToString() & " " & (e.Row Is row).ToString())
-        AddHandler ds.dlms.dlmsRowChanged, Sub(s, e) seen.Add("Changed " & e.Action.ToString() & " " & (e.Row Is row).ToString())
-        AddHandler ds.dlms.dlmsRowDeleting, Sub(s, e) seen.Add("Deleting " & e.Action.ToString() & " " & (e.Row Is row).ToString())
-        AddHandler ds.dlms.dlmsRowDeleted, Sub(s, e) seen.Add("Deleted " & e.Action.ToString() & " " & (e.Row Is row).ToString())
+        Dim record = Function(name As String) New dlms1DataSet.dlmsRowChangeEventHandler(
+                         Sub(s, e) seen.Add(name & " " & e.Action.ToString() & " " & (e.Row Is row).ToString()))
+        AddHandler ds.dlms.dlmsRowChanging, record("Changing")
+        AddHandler ds.dlms.dlmsRowChanged, record("Changed")
+        AddHandler ds.dlms.dlmsRowDeleting, record("Deleting")
+        AddHandler ds.dlms.dlmsRowDeleted, record("Deleted")
 
         row.Age = 35
         Assert.Equal({"Changing Change True", "Changed Change True"}, seen)
